@@ -10,6 +10,7 @@ Partial Public Class Window1
   ''' Raises GotFocus below, so the colour list opens as soon as the window loads.
   ''' </summary>
   Private Sub Window1_Loaded(ByVal sender As Object, ByVal e As System.Windows.RoutedEventArgs) Handles Me.Loaded
+    Me.cboSolidBrushColors.ItemsSource = GetType(Media.Brushes).GetProperties()
     ' Set the focus on the combo box.
     Me.cboSolidBrushColors.Focus()
   End Sub
