@@ -9,7 +9,7 @@ Public Class AjaxStyleComboBox
 
   Public Sub New()
     Me.IsEditable = True
-    ' Bubbles up from the inner text box once the text is matched to an item.
+    ' TextChanged bubbles up from the text box in the template.
     Me.AddHandler(Primitives.TextBoxBase.TextChangedEvent, New TextChangedEventHandler(AddressOf Me.Text_Changed))
   End Sub
 
